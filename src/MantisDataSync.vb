@@ -456,6 +456,9 @@ Public Class MantisDataSync
         Else
             Throw compErr
         End If
+
+        'Mantis 1.2 and newer take the 1.2 branch's handling of notes.
+        MVER_120 = verActual(0) > 1 OrElse (verActual(0) = 1 AndAlso verActual(1) >= 2)
     End Sub
     ''' <summary>
     ''' Generates a list of Mantis custom fields that are returned in
@@ -1111,7 +1114,7 @@ Public Class MantisDataSync
                                             Dim ActingUser As New MantisSoapConnect.AccountData
 
                                             ActingUser.name = _spiraLoginUser
-                                            iRes.CreatorId = GetUserIDFromExternalKey(ActingUser, transferArgs.spiraMappings.mapUsers, projectMapping.ProjectId, _spiraClient)
+                                            iRes.CreatorId = GetUserIDFromExternalKey(ActingUser, transferArgs.spiraMappings.mapUsers, projectMapping.InternalId, _spiraClient)
                                             iRes.IncidentId = iNew.IncidentId
                                             iRes.Resolution = "Incident #" & iNew.IncidentId & " imported from Mantis issue #" & "<a target='_blank' href='" & _mantisURL & MANTIS_ISSUEVIEW.Replace("%id%", item.id) & "'>" & item.id & "</a>."
 
