@@ -93,7 +93,8 @@ Public Class MantisConnectService
     <WebMethod, SoapRpcMethod(RequestNamespace:=NS, ResponseNamespace:=NS)>
     Public Function mc_project_get_users(ByVal username As String, ByVal password As String, <SoapElement(DataType:="integer")> ByVal project_id As String, <SoapElement(DataType:="integer")> ByVal access As String) As <SoapElement("return")> AccountData()
         CheckLogin(username, password)
-        Return (From u In Data.Users Where Project(project_id).Members.Contains(u.name)
+        Dim members As List(Of String) = Project(project_id).Members
+        Return (From u In Data.Users Where members.Contains(u.name)
                 Select New AccountData With {.id = u.id, .name = u.name, .real_name = u.real_name, .email = u.email}).ToArray
     End Function
 

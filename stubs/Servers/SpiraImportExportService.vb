@@ -52,7 +52,8 @@ Public Class SpiraImportExportService
     Private Data As SpiraData = StateFile.Load(Of SpiraData)(FILE_NAME)
 
     ''' <summary>
-    ''' The project that Connection_ConnectToProject kept in the session.
+    ''' The project that Connection_ConnectToProject kept in the session; read once a call, so that
+    ''' a call on project data without one fails.
     ''' </summary>
     Private ReadOnly Property ProjectId As Integer
         Get
@@ -137,12 +138,14 @@ Public Class SpiraImportExportService
 
     <WebMethod(EnableSession:=True)>
     Public Function CustomProperty_RetrieveProjectProperties(ByVal artifactTypeId As Integer) As RemoteCustomProperty()
-        Return Data.CustomProperties.Where(Function(p) p.ProjectId = ProjectId).ToArray
+        Dim project As Integer = ProjectId
+        Return Data.CustomProperties.Where(Function(p) p.ProjectId = project).ToArray
     End Function
 
     <WebMethod(EnableSession:=True)>
     Public Function Release_Retrieve(ByVal activeOnly As Boolean) As RemoteRelease()
-        Return Data.Releases.Where(Function(r) r.ProjectId = ProjectId AndAlso (r.Active OrElse Not activeOnly)).ToArray
+        Dim project As Integer = ProjectId
+        Return Data.Releases.Where(Function(r) r.ProjectId = project AndAlso (r.Active OrElse Not activeOnly)).ToArray
     End Function
 
     <WebMethod(EnableSession:=True)>
@@ -156,12 +159,14 @@ Public Class SpiraImportExportService
 
     <WebMethod(EnableSession:=True)>
     Public Function Incident_RetrieveNew(ByVal creationDate As Date) As RemoteIncident()
-        Return Data.Incidents.Where(Function(i) i.ProjectId = ProjectId AndAlso i.CreationDate > creationDate).ToArray
+        Dim project As Integer = ProjectId
+        Return Data.Incidents.Where(Function(i) i.ProjectId = project AndAlso i.CreationDate > creationDate).ToArray
     End Function
 
     <WebMethod(EnableSession:=True)>
     Public Function Incident_RetrieveById(ByVal incidentId As Integer) As RemoteIncident
-        Return Data.Incidents.FirstOrDefault(Function(i) i.ProjectId = ProjectId AndAlso i.IncidentId = incidentId)
+        Dim project As Integer = ProjectId
+        Return Data.Incidents.FirstOrDefault(Function(i) i.ProjectId = project AndAlso i.IncidentId = incidentId)
     End Function
 
     <WebMethod(EnableSession:=True)>
@@ -177,7 +182,8 @@ Public Class SpiraImportExportService
 
     <WebMethod(EnableSession:=True)>
     Public Sub Incident_Update(ByVal remoteIncident As RemoteIncident)
-        Dim index As Integer = Data.Incidents.FindIndex(Function(i) i.ProjectId = ProjectId AndAlso i.IncidentId = remoteIncident.IncidentId)
+        Dim project As Integer = ProjectId
+        Dim index As Integer = Data.Incidents.FindIndex(Function(i) i.ProjectId = project AndAlso i.IncidentId = remoteIncident.IncidentId)
         If index < 0 Then Throw New Exception("Incident " & remoteIncident.IncidentId & " does not exist in the project.")
         remoteIncident.LastUpdateDate = Now
         Data.Incidents(index) = remoteIncident
