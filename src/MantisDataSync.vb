@@ -821,6 +821,9 @@ Public Class MantisDataSync
                     'Add to list of versions -- to be now looked up.
                     ReDim Preserve xferArgs.spiraMappings.mapReleases(xferArgs.spiraMappings.mapReleases.Length)
                     xferArgs.spiraMappings.mapReleases(xferArgs.spiraMappings.mapReleases.Length - 1) = NewDM
+                    pVer.id = NewExtKey
+                    ReDim Preserve xferArgs.mantisEnums.listReleases(xferArgs.mantisEnums.listReleases.Length)
+                    xferArgs.mantisEnums.listReleases(xferArgs.mantisEnums.listReleases.Length - 1) = pVer
                 Catch ex As Exception
                     LogMessage(FName, "Error creating release in Mantis:", ex, 1)
                 End Try

@@ -85,6 +85,7 @@ Public Class SyncTests
     <Fact>
     Public Sub Export_SendsANewSpiraIncidentToMantis()
         SyncRun.Reset()
+        SyncRun.Incident(1).Element(S + "DetectedReleaseId").AddAfterSelf(New XElement(S + "ResolvedReleaseId", 1))
         Assert.Equal(ServiceReturnType.OK, SyncRun.Execute())
 
         Dim issueId As String = ArtifactMappings(3).Single(Function(m) m.Value = 1).Key
@@ -96,9 +97,10 @@ Public Class SyncTests
         Assert.Equal("minor", issue.Element("severity").Element("name").Value)
         Assert.Equal("new", issue.Element("status").Element("name").Value)
         Assert.Equal("fred", issue.Element("reporter").Element("name").Value)
-        'Spira release 1 had no Mantis version: one is created and mapped.
+        'Spira release 1 had no Mantis version: one is created, mapped, and found again for the other field.
         Dim version As XElement = SyncRun.Items(SyncRun.Mantis, "ProjectVersion").Single(Function(v) v.Element("name").Value = issue.Element("version").Value)
         Assert.Equal("First release (1.0) [Imported]", version.Element("name").Value)
+        Assert.Equal(version.Element("name").Value, issue.Element("fixed_in_version")?.Value)
         Assert.Equal(1, ArtifactMappings(4)(version.Element("id").Value))
         Assert.Equal({"Seen on every report of December."}, issue.Element("notes").Elements.Select(Function(n) n.Element("text").Value))
         Assert.Contains(SyncRun.Entries(), Function(e) e.StartsWith("SuccessAudit") AndAlso e.Contains("Spira to Mantis complete. 1 new issues, 0 issues with errors."))
