@@ -368,8 +368,11 @@ Public Class MantisDataSync
             Case "Leaving"
                 Indent = Space((logLevelList.Count - 1) * 5) & "« [" & inFunc & "]"
                 inMsg = logLevelString & Indent & vbNewLine
-                logLevelList.Remove(logLevelList.Count - 1)
-                logLevelString = logLevelString.Substring(0, logLevelString.Trim.LastIndexOf(vbCr) + 1)
+                'Levels that called methods left open, having thrown before leaving, close with this one.
+                Do
+                    logLevelList.Remove(logLevelList.Count - 1)
+                    logLevelString = logLevelString.Substring(0, logLevelString.Trim.LastIndexOf(vbLf) + 1)
+                Loop While logLevelString.Contains("» [" & inFunc & "]" & vbNewLine)
             Case Else   'Falls under any condition not specified above.
                 Indent = Space(logLevelList.Count * 5)
                 inMsg = logLevelString & Indent & inMsg.Replace(vbCrLf, vbCrLf & Indent)
@@ -1412,6 +1415,7 @@ Public Class MantisDataSync
                 errText = errText & Environment.NewLine & "UnauthorizedAccess detected. Temp Path is: " & IO.Path.GetTempPath() & " Be sure this path has full NTFS control given to the user that is running the DataSync Service."
             End If
             LogMessage(FUNC_NAME, errText, ex, 1)
+            LogMessage(FUNC_NAME, "Leaving", EventLogEntryType.Information, 1)
             Throw
         End Try
 

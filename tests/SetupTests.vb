@@ -9,6 +9,9 @@ Public Class SetupTests
         SyncRun.Reset()
         Assert.ThrowsAny(Of Exception)(Sub() SyncRun.Setup(mantisPassword:=""))
         Assert.Contains(SyncRun.Entries(), Function(e) e.StartsWith("Error") AndAlso e.Contains("Not all of the required variables were set"))
+        'A refused Setup leaves no level open in the log: the next one's entries start at its own.
+        Assert.ThrowsAny(Of Exception)(Sub() SyncRun.Setup(mantisPassword:="", custom01:="yes"))
+        Assert.Contains(SyncRun.Entries(), Function(e) e.StartsWith("Warning: » [Setup]" & vbCrLf & "     Error parsing"))
     End Sub
 
     <Theory>
