@@ -1323,6 +1323,7 @@ Public Class MantisDataSync
         Catch ex As Exception
             'Any errors are reported here.
             LogMessage(FUNC_NAME, "Error during syncronization:", ex, 1)
+            Execute = ServiceReturnType.DataError
         End Try
 
         LogMessage(FUNC_NAME, "Leaving", EventLogEntryType.Information, 1)

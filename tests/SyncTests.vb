@@ -127,6 +127,18 @@ Public Class SyncTests
     End Sub
 
     <Fact>
+    Public Sub ARunStoppedByAnError_IsNotReportedAsOK_AndLeavesNoLevelOpenInTheLog()
+        SyncRun.Reset()
+        SyncRun.Spira.Root.Element(S + "User").Element(S + "Password").Value = "changed"
+        Assert.Equal(ServiceReturnType.DataError, SyncRun.Execute())
+        Assert.Contains(SyncRun.Entries(), Function(e) e.StartsWith("Error") AndAlso e.Contains("Invalid credentials"))
+        'The next run's entries open with its own level only.
+        SyncRun.Reset()
+        SyncRun.Execute()
+        Assert.All(SyncRun.Entries(), Sub(e) Assert.StartsWith("SuccessAudit: » [Execute]" & vbCrLf & "     Syncronization", e))
+    End Sub
+
+    <Fact>
     Public Sub Import_PagesThroughAllOfAProjectsIssues()
         SyncRun.Reset()
         Dim template As XElement = SyncRun.Issue(2)
