@@ -887,4 +887,141 @@ Namespace SpiraImportExport
     Public Class RemoteSetting
     End Class
     
+    ''' <summary>
+    ''' The XmlType namespace must equal the service namespace used in the method attributes.
+    ''' Otherwise the serializer will not match this class to response elements.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.18034"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.branonor.com/SpiraTest/Services/v2.2/")>  _
+    Public Class RemoteTestStepParameter
+        
+        ''' <summary>
+        ''' Both fields start as Nothing. An unset name or value is left out of the request.
+        ''' </summary>
+        Private nameField As String
+        
+        Private valueField As String
+        
+        Public Property Name() As String
+            Get
+                Return Me.nameField
+            End Get
+            Set
+                Me.nameField = value
+            End Set
+        End Property
+        
+        Public Property Value() As String
+            Get
+                Return Me.valueField
+            End Get
+            Set
+                Me.valueField = value
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.18034"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.branonor.com/SpiraTest/Services/v2.2/")>  _
+    Public Class RemoteTestCaseParameter
+        
+        ''' <summary>
+        ''' The id is nullable so that a parameter without an id can still be represented.
+        ''' </summary>
+        Private testCaseParameterIdField As System.Nullable(Of Integer)
+        
+        ''' <summary>
+        ''' This Integer is not nullable, so an unset test case id is sent as 0.
+        ''' </summary>
+        Private testCaseIdField As Integer
+        
+        Private nameField As String
+        
+        Private defaultValueField As String
+        
+        ''' <summary>
+        ''' With IsNullable set, a Nothing id is written as an element marked xsi:nil="true" instead
+        ''' of being left out. The server therefore always sees the element.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public Property TestCaseParameterId() As System.Nullable(Of Integer)
+            Get
+                Return Me.testCaseParameterIdField
+            End Get
+            Set
+                Me.testCaseParameterIdField = value
+            End Set
+        End Property
+        
+        Public Property TestCaseId() As Integer
+            Get
+                Return Me.testCaseIdField
+            End Get
+            Set
+                Me.testCaseIdField = value
+            End Set
+        End Property
+        
+        Public Property Name() As String
+            Get
+                Return Me.nameField
+            End Get
+            Set
+                Me.nameField = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' DefaultValue may be Nothing. In that case the element is omitted from the XML.
+        ''' </summary>
+        Public Property DefaultValue() As String
+            Get
+                Return Me.defaultValueField
+            End Get
+            Set
+                Me.defaultValueField = value
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.18034"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.branonor.com/SpiraTest/Services/v2.2/")>  _
+    Public Class RemoteRequirementTestCaseMapping
+        
+        ''' <summary>
+        ''' Both ids are plain Integers and default to 0. A mapping built without setting them sends
+        ''' 0 for each.
+        ''' </summary>
+        Private requirementIdField As Integer
+        
+        Private testCaseIdField As Integer
+        
+        Public Property RequirementId() As Integer
+            Get
+                Return Me.requirementIdField
+            End Get
+            Set
+                Me.requirementIdField = value
+            End Set
+        End Property
+        
+        Public Property TestCaseId() As Integer
+            Get
+                Return Me.testCaseIdField
+            End Get
+            Set
+                Me.testCaseIdField = value
+            End Set
+        End Property
+    End Class
+    
 End Namespace

@@ -131,4 +131,78 @@ Namespace MantisSoapConnect
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
     Public Delegate Sub mc_issue_relationship_addCompletedEventHandler(ByVal sender As Object, ByVal e As mc_issue_relationship_addCompletedEventArgs)
     
+    ''' <summary>
+    ''' Each delegate in this namespace is the handler type for the matching Completed event of the
+    ''' bug-tracker client. The handler gets the client instance that ran the call as sender, and
+    ''' the outcome of the call in e. Every operation here has its own typed args class, so each one
+    ''' has a returned value to read. Read that value only after checking that e.Error is Nothing
+    ''' and e.Cancelled is False.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_issue_relationship_deleteCompletedEventHandler(ByVal sender As Object, ByVal e As mc_issue_relationship_deleteCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_issue_updateCompletedEventHandler(ByVal sender As Object, ByVal e As mc_issue_updateCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_addCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_addCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_attachment_addCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_attachment_addCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_attachment_deleteCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_attachment_deleteCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_attachment_getCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_attachment_getCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_deleteCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_deleteCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_get_attachmentsCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_get_attachmentsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_get_categoriesCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_get_categoriesCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_get_custom_fieldsCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_get_custom_fieldsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_get_issue_headersCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_get_issue_headersCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_get_issuesCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_get_issuesCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_get_released_versionsCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_get_released_versionsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_get_unreleased_versionsCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_get_unreleased_versionsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_get_usersCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_get_usersCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_get_versionsCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_get_versionsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_version_addCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_version_addCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_version_deleteCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_version_deleteCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_project_version_updateCompletedEventHandler(ByVal sender As Object, ByVal e As mc_project_version_updateCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_projects_get_user_accessibleCompletedEventHandler(ByVal sender As Object, ByVal e As mc_projects_get_user_accessibleCompletedEventArgs)
+    
+    ''' <summary>
+    ''' mc_version has its own args class like every other operation in this namespace, so its
+    ''' handler reads the outcome from that class after the e.Error check.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929")>  _
+    Public Delegate Sub mc_versionCompletedEventHandler(ByVal sender As Object, ByVal e As mc_versionCompletedEventArgs)
+    
 End Namespace

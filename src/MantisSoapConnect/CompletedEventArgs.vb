@@ -7,6 +7,148 @@ Imports System.Xml.Serialization
 
 Namespace MantisSoapConnect
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class mc_versionCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        ''' <summary>
+        ''' Each completed-event class keeps the raw result array and exposes only its first
+        ''' element, typed for one call.
+        ''' </summary>
+        Private results() As Object
+        
+        ''' <summary>
+        ''' Friend limits construction to this assembly. The results array is stored by reference,
+        ''' not copied, so later changes to it through another reference show up in Result.
+        ''' </summary>
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                ' RaiseExceptionIfNecessary runs before results is touched. If the call failed it
+                ' throws a TargetInvocationException wrapping Error, and if it was cancelled it
+                ' throws an InvalidOperationException. Check Error and Cancelled first to avoid
+                ' these exceptions.
+                Me.RaiseExceptionIfNecessary
+                ' results(0) holds the call's single return value. Option Strict Off lets this
+                ' CType compile, so a value of another type fails only at run time, with an
+                ' InvalidCastException.
+                Return CType(Me.results(0),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class mc_enum_statusCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        ''' <summary>
+        ''' This result and the three below share one shape, an ObjectRef array from an enum call,
+        ''' and differ only in which list was requested.
+        ''' </summary>
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As ObjectRef()
+            Get
+                ' The same guard applies here. The cast passes Nothing through as Nothing, and an
+                ' empty array is a valid result, so callers must handle both before indexing.
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),ObjectRef())
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class mc_enum_prioritiesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As ObjectRef()
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),ObjectRef())
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class mc_enum_severitiesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As ObjectRef()
+            Get
+                ' For failed calls, reading Result throws here instead of returning, so wrap it or
+                ' test Error first.
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),ObjectRef())
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class mc_enum_reproducibilitiesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            ' The base constructor records the exception, the cancelled flag and userState before
+            ' results is stored, so Error and Cancelled are readable even when results is Nothing.
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As ObjectRef()
+            Get
+                ' Same guard as above. Result for reproducibilities can be Nothing or empty, like
+                ' the other enum results.
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),ObjectRef())
+            End Get
+        End Property
+    End Class
+    
     ''' <summary>
     ''' Carries the outcome of one asynchronous call whose reply is an array of ObjectRef. Every
     ''' class in this file follows the same rule. The error and the cancel flag go to the base
@@ -959,4 +1101,128 @@ Namespace MantisSoapConnect
             End Get
         End Property
     End Class
+    
+    ''' <summary>
+    ''' Carries the outcome of an asynchronous mc_filter_get call to its completion handler; the
+    ''' classes below repeat this pattern for their own result types.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class mc_filter_getCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        ''' <summary>
+        ''' Holds the call's return values in order; Result reads only index 0. The array is kept as
+        ''' passed, not copied.
+        ''' </summary>
+        Private results() As Object
+
+        ''' <summary>
+        ''' Friend, so only code in this assembly builds these; exception and cancelled pass
+        ''' straight to the base class.
+        ''' </summary>
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        Public ReadOnly Property Result() As FilterData()
+            Get
+                ' Throws before the cast if the call failed or was cancelled: a failure comes
+                ' wrapped in TargetInvocationException, a cancel raises InvalidOperationException.
+                ' Check Error and Cancelled first to avoid the throw.
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),FilterData())
+            End Get
+        End Property
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class mc_filter_get_issuesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        Public ReadOnly Property Result() As IssueData()
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),IssueData())
+            End Get
+        End Property
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class mc_filter_get_issue_headersCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        Public ReadOnly Property Result() As IssueHeaderData()
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),IssueHeaderData())
+            End Get
+        End Property
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class mc_config_get_stringCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' A Nothing first element comes back as Nothing, not as an empty string.
+                Return CType(Me.results(0),String)
+            End Get
+        End Property
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class mc_issue_checkinCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+        Private results() As Object
+
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' A Nothing first element converts to False, so False alone does not prove the
+                ' service returned a value.
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
 End Namespace
