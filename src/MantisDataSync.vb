@@ -688,7 +688,7 @@ Public Class MantisDataSync
                         If mapping.Value.InternalId = customProp.CustomPropertyId Then
                             mantisGenerateCustomField = New MantisSoapConnect.CustomFieldValueForIssueData
                             mantisGenerateCustomField.field = New MantisSoapConnect.ObjectRef
-                            If customProp.CustomPropertyTypeId = 1 Then   'Text
+                            If customProp.CustomPropertyTypeId = CUSTOM_PROPERTY_TYPE_TEXT Then
                                 mantisGenerateCustomField.value = fieldValue
                                 mantisGenerateCustomField.field.name = mapping.Value.ExternalKey
                                 mantisGenerateCustomField.field.id = ""
@@ -950,8 +950,6 @@ Public Class MantisDataSync
     ''' <param name="source">String html input text.</param>
     ''' <returns>String plain text value.</returns>
     Private Function HTMLRenderAsPlainText(ByVal source As String) As String
-        Dim Origin As String = source
-
         source = System.Text.RegularExpressions.Regex.Replace(source, "<([ovwxp]:\w+)>.*</([ovwxp]:\w+)>", "", System.Text.RegularExpressions.RegexOptions.IgnoreCase)  '//Office Tags
         source = source.Replace(vbLf, " ").Replace(vbCr, " ")                                               '//New lines
         source = source.Replace(vbTab, "")                                                                  '//Spaces?
@@ -1076,7 +1074,6 @@ Public Class MantisDataSync
 
                         While mantisIssues.Length > 0
                             For Each item In mantisIssues
-                                Dim Log_ItemPrefix As String = "Error with Issue #" & item.id & " from Mantis. (Int Project ID: """ & projectMapping.InternalId & """; ExternalKey: """ & projectMapping.ExternalKey & """):" & vbNewLine
                                 Dim Log_ExtraData As String = ""
 
                                 'If dataMap is less than 1 [New Incident]
@@ -1084,7 +1081,7 @@ Public Class MantisDataSync
                                     Dim newIncident As New SpiraImportExport.RemoteIncident
 
                                     'Copy the incidents and check for warnings.
-                                    Dim success As Boolean = spiraCopyIncidentfromMantis(item, transferArgs, newIncident, Log_ExtraData)
+                                    spiraCopyIncidentfromMantis(item, transferArgs, newIncident, Log_ExtraData)
                                     Dim transferWarnings() As FieldsNoMapping.FieldTag = spiraCheckWarningIncidentStatus(newIncident, item)
                                     warningReport.AddItems(transferWarnings)
 
@@ -1145,17 +1142,17 @@ Public Class MantisDataSync
                                     If item.last_updated > lastSyncDate.Value.AddHours(_timeOffsetHours) Then
                                         LogMessage("", "Issue ID#" & item.id & " updated since last run.", EventLogEntryType.Information, 1)
 
-                                        Dim remNote As SpiraImportExport.RemoteIncident = _spiraClient.Incident_RetrieveById(GetIDFromExternalKey(item.id, transferArgs.spiraMappings.mapIncident, projectMapping.InternalId, Nothing))
+                                        Dim remIncident As SpiraImportExport.RemoteIncident = _spiraClient.Incident_RetrieveById(GetIDFromExternalKey(item.id, transferArgs.spiraMappings.mapIncident, projectMapping.InternalId, Nothing))
 
-                                        If Not remNote Is Nothing Then
+                                        If Not remIncident Is Nothing Then
 
                                             'Copy the incidents and check for warnings.
-                                            Dim success As Boolean = spiraCopyIncidentfromMantis(item, transferArgs, remNote, Log_ExtraData, True)
-                                            Dim transferWarnings() As FieldsNoMapping.FieldTag = spiraCheckWarningIncidentStatus(remNote, item)
+                                            spiraCopyIncidentfromMantis(item, transferArgs, remIncident, Log_ExtraData, True)
+                                            Dim transferWarnings() As FieldsNoMapping.FieldTag = spiraCheckWarningIncidentStatus(remIncident, item)
                                             warningReport.AddItems(transferWarnings)
 
                                             Try
-                                                _spiraClient.Incident_Update(remNote)
+                                                _spiraClient.Incident_Update(remIncident)
                                                 Log_SuccessUpd = Log_SuccessUpd + 1
 
                                             Catch ex As Exception
@@ -1164,10 +1161,10 @@ Public Class MantisDataSync
                                                 Log_ItemError = Log_ItemError + 1
                                             End Try
 
-                                            Dim oldRes() As SpiraImportExport.RemoteIncidentResolution = _spiraClient.Incident_RetrieveResolutions(remNote.IncidentId)
+                                            Dim oldRes() As SpiraImportExport.RemoteIncidentResolution = _spiraClient.Incident_RetrieveResolutions(remIncident.IncidentId)
 
                                             'Transfer comments to note.
-                                            Dim Resolutions() As SpiraImportExport.RemoteIncidentResolution = spiraCopyIncidentNotesfromMantis(item.notes, oldRes, transferArgs, remNote.IncidentId)
+                                            Dim Resolutions() As SpiraImportExport.RemoteIncidentResolution = spiraCopyIncidentNotesfromMantis(item.notes, oldRes, transferArgs, remIncident.IncidentId)
                                             If Resolutions IsNot Nothing Then
                                                 If Resolutions.Length > 0 Then
                                                     _spiraClient.Incident_AddResolutions(Resolutions)
@@ -1208,7 +1205,6 @@ Public Class MantisDataSync
 
                         'Translate Spira Issues into Mantis API calls.
                         For Each item In spiraIssues
-                            Dim Log_ItemPrefix As String = "Error with Issue #" & item.IncidentId & " from Spira. (Int Project ID: """ & projectMapping.InternalId & """; ExternalKey: """ & projectMapping.ExternalKey & """):" & vbNewLine
                             Dim Log_ExtraData As String = ""
 
                             'Check mapping
@@ -1217,10 +1213,10 @@ Public Class MantisDataSync
                             'If no URID exists, then we need to export, else it is updated
                             ' and handled elsewhere.
                             If exKey Is Nothing OrElse String.IsNullOrEmpty(exKey) Then
-                                Dim ooccFieldError As FieldsNoMapping.FieldTag = Nothing
-                                Dim newIssue As MantisSoapConnect.IssueData = mantisCopyIncidentfromSpira(item, transferArgs, projectMapping, ooccFieldError)
-                                If Not ooccFieldError Is Nothing Then
-                                    warningReport.Add(ooccFieldError)
+                                Dim fieldWarning As FieldsNoMapping.FieldTag = Nothing
+                                Dim newIssue As MantisSoapConnect.IssueData = mantisCopyIncidentfromSpira(item, transferArgs, projectMapping, fieldWarning)
+                                If Not fieldWarning Is Nothing Then
+                                    warningReport.Add(fieldWarning)
                                 End If
 
                                 Dim transferWarnings() As FieldsNoMapping.FieldTag = mantisCheckWarningIncidentStatus(newIssue, item, transferArgs)
@@ -1230,16 +1226,16 @@ Public Class MantisDataSync
 
                                 If transferErrors.Length = 0 Then
                                     'Begin transfer of copied incident.
-                                    Dim ExportSuccessor As Boolean = False
-                                    Dim ssExtKey As String = ""
+                                    Dim ExportSuccess As Boolean = False
+                                    Dim newIssueKey As String = ""
                                     Try
-                                        ssExtKey = _mantisClient.mc_issue_add(_mantisLoginUser, _mantisLoginPass, newIssue)
-                                        ExportSuccessor = True
+                                        newIssueKey = _mantisClient.mc_issue_add(_mantisLoginUser, _mantisLoginPass, newIssue)
+                                        ExportSuccess = True
                                     Catch ex As System.Web.Services.Protocols.SoapException
                                         If ex.Message.Contains("Error Type: SYSTEM NOTICE") Then
                                             Dim Alert As String = " - Warning transferring incident #" & item.IncidentId & ":" & vbNewLine & ex.Message.Replace(_mantisLoginPass, "*pswd*")
                                             LogMessage(FUNC_NAME, Alert, EventLogEntryType.Warning, 1000)
-                                            ExportSuccessor = True
+                                            ExportSuccess = True
                                         End If
                                         Log_ItemError = Log_ItemError + 1
                                     Catch ex As Exception
@@ -1249,11 +1245,11 @@ Public Class MantisDataSync
                                     End Try
 
                                     'If non nothing (no error encountered)
-                                    If ExportSuccessor Then
+                                    If ExportSuccess Then
                                         Log_SuccessOUT = Log_SuccessOUT + 1
                                         Dim newDm As New SpiraImportExport.RemoteDataMapping
                                         With newDm
-                                            .ExternalKey = ssExtKey
+                                            .ExternalKey = newIssueKey
                                             .InternalId = item.IncidentId
                                             .ProjectId = projectMapping.InternalId
                                         End With
@@ -1279,9 +1275,9 @@ Public Class MantisDataSync
                                                 NewMn.view_state = mantisGetObjRefFromInternalID("public", transferArgs.mantisEnums.enuViewState)
 
                                                 Try
-                                                    _mantisClient.mc_issue_note_add(_mantisLoginUser, _mantisLoginPass, ssExtKey, NewMn)
+                                                    _mantisClient.mc_issue_note_add(_mantisLoginUser, _mantisLoginPass, newIssueKey, NewMn)
                                                 Catch ex As Exception
-                                                    Log_ExtraData = Log_ExtraData & " - Error transferring notes for Issue #" & ssExtKey & ":"
+                                                    Log_ExtraData = Log_ExtraData & " - Error transferring notes for Issue #" & newIssueKey & ":"
                                                     LogMessage(FUNC_NAME, Log_ExtraData, ex, 1)
                                                 End Try
                                             Next
@@ -1501,12 +1497,12 @@ Public Class MantisDataSync
                                     Dim cpType As Integer = cpDefinition.CustomPropertyTypeId
                                     Dim bConvOk As Boolean = False
                                     Select Case cpType
-                                        Case 1  'Text: No conversion needed.
+                                        Case CUSTOM_PROPERTY_TYPE_TEXT  'No conversion needed.
                                             bConvOk = spiraSetCustomProperty(inSpiraIssue, cpName, customField.value)
                                             If Not bConvOk Then
                                                 errMsg = errMsg & " - Mantis custom field '" & customField.field.name & "' has value '" & customField.value & "' and could not be set in Spira." & vbNewLine
                                             End If
-                                        Case 2  'List: Custom mapping.
+                                        Case CUSTOM_PROPERTY_TYPE_LIST  'Custom mapping.
                                             bConvOk = spiraSetCustomProperty(inSpiraIssue, cpName, customField.value, inArgs.spiraMappings.mapCustomProps.CustomPropsValueList(cpId))
                                             If Not bConvOk Then
                                                 errMsg = errMsg & " - Mantis custom field '" & customField.field.name & "' has value '" & customField.value & "' with no list mapping in Spira." & vbNewLine
@@ -1725,7 +1721,7 @@ Public Class MantisDataSync
                 End If
             Else
                 mantisGetUserKeyFromInternalID = New MantisSoapConnect.AccountData
-                mantisGetUserKeyFromInternalID.name = extName.ToString
+                mantisGetUserKeyFromInternalID.name = extName
                 mantisGetUserKeyFromInternalID.id = ""
             End If
         End If
@@ -1756,8 +1752,8 @@ Public Class MantisDataSync
 
             Dim authResult = Client.Connection_Authenticate(inUser, inPass)
 
-            If Not (authResult) Then
-                Throw New System.Exception(("Could not authenticate with " & ProductName & " at " & Client.url & " -- Invalid credentials."))
+            If Not authResult Then
+                Throw New System.Exception("Could not authenticate with " & ProductName & " at " & Client.url & " -- Invalid credentials.")
             End If
         Catch ex As System.Exception
             Throw New Exception("Could not configure client. See innerException for details.", ex)
@@ -1796,7 +1792,7 @@ Public Class MantisDataSync
                 newRelease.CreatorId = 1
                 newRelease.Description = mantisReleases(count).description
                 newRelease.ProjectId = projectID
-                newRelease.Name = mantisReleases(count).name.Trim & " (#" & externalKey.ToString & ")"
+                newRelease.Name = mantisReleases(count).name.Trim & " (#" & externalKey & ")"
                 newRelease.VersionNumber = mantisReleases(count).name.Trim
 
                 Dim ReleaseOut As SpiraImportExport.RemoteRelease = inSpiraClient.Release_Create(newRelease, Nothing)
@@ -2086,7 +2082,7 @@ Public Class MantisDataSync
                                                                Nothing)
 
             Dim strID As String = "Null"
-            If Not GetVersionIDFromExternalKey Is Nothing Then strID = CInt(GetVersionIDFromExternalKey).ToString
+            If Not GetVersionIDFromExternalKey Is Nothing Then strID = GetVersionIDFromExternalKey.ToString
             LogMessage(FuncName, "TRACE: GetVersionIDFromExternalKey = " & strID & "; CreateNew = " & CreateNew.ToString, EventLogEntryType.Information, 1)
             'If we can create new values and the version was not found...
             If CreateNew AndAlso GetVersionIDFromExternalKey Is Nothing Then
@@ -2126,19 +2122,19 @@ Public Class MantisDataSync
         Const FuncName As String = "mantisRetreiveIssues"
         LogMessage(FuncName, "Entering", EventLogEntryType.Information, 1)
 
-        Dim Stack As Integer
+        Dim Attempt As Integer
         mantisRetreiveIssues = New MantisSoapConnect.IssueData() {}
         Dim callIssues(-1) As MantisSoapConnect.IssueData
 
-        Stack = 1
-        While Stack <= 6
+        Attempt = 1
+        While Attempt <= 6
             Try
                 callIssues = _mantisClient.mc_project_get_issues(_mantisLoginUser, _mantisLoginPass, inProjectID, inPageNum.ToString, MANTIS_ISSUESPERGET)
             Catch ex As Exception
                 Dim msg As String = "Error pulling page #" & inPageNum.ToString & " from Mantis. Error reported:"
                 LogMessage(FuncName, msg, ex, 1)
                 inPageNum = inPageNum + 1
-                Stack = Stack + 1
+                Attempt = Attempt + 1
                 Continue While
             End Try
             Exit While
@@ -2174,45 +2170,45 @@ Public Class MantisDataSync
         LogMessage(FuncName, "Entering", EventLogEntryType.Information, 1)
         mantisCopyIncidentfromSpira = Nothing
 
-        Dim ooccIssueData As New MantisSoapConnect.IssueData
+        Dim newIssue As New MantisSoapConnect.IssueData
         Try
-            ooccIssueData.date_submitted = spiraIssue.CreationDate
-            ooccIssueData.date_submittedSpecified = True
-            ooccIssueData.description = HTMLRenderAsPlainText(spiraIssue.Description)
-            ooccIssueData.last_updated = spiraIssue.LastUpdateDate
-            ooccIssueData.last_updatedSpecified = True
-            ooccIssueData.project = New MantisSoapConnect.ObjectRef
-            ooccIssueData.project.id = spiraProject.ExternalKey
-            ooccIssueData.summary = spiraIssue.Name
+            newIssue.date_submitted = spiraIssue.CreationDate
+            newIssue.date_submittedSpecified = True
+            newIssue.description = HTMLRenderAsPlainText(spiraIssue.Description)
+            newIssue.last_updated = spiraIssue.LastUpdateDate
+            newIssue.last_updatedSpecified = True
+            newIssue.project = New MantisSoapConnect.ObjectRef
+            newIssue.project.id = spiraProject.ExternalKey
+            newIssue.summary = spiraIssue.Name
 
-            ooccIssueData.id = "0"
-            ooccIssueData.category = spiraGetExtKeyFromInternalID(spiraIssue.IncidentTypeId, xferArgs.spiraMappings.mapType, xferArgs.spiraProjectID)
-            If String.IsNullOrEmpty(ooccIssueData.category) OrElse Not mantisDoesExist(ooccIssueData.category, xferArgs.mantisEnums.listCategories) Then
+            newIssue.id = "0"
+            newIssue.category = spiraGetExtKeyFromInternalID(spiraIssue.IncidentTypeId, xferArgs.spiraMappings.mapType, xferArgs.spiraProjectID)
+            If String.IsNullOrEmpty(newIssue.category) OrElse Not mantisDoesExist(newIssue.category, xferArgs.mantisEnums.listCategories) Then
                 'Mantis still does not support the ability to add categories during transfer.
                 If xferArgs.mantisEnums.listCategories.Length > 0 Then
-                    ooccIssueData.category = xferArgs.mantisEnums.listCategories(0)
+                    newIssue.category = xferArgs.mantisEnums.listCategories(0)
                 End If
-                ReportFields = New FieldsNoMapping.FieldTag("category", ooccIssueData.category)
+                ReportFields = New FieldsNoMapping.FieldTag("category", newIssue.category)
             End If
 
-            ooccIssueData.priority = mantisGetObjRefFromInternalID(spiraIssue.PriorityId, xferArgs.spiraMappings.mapPriority, xferArgs.spiraProjectID, xferArgs.mantisEnums.enuPriority)
-            ooccIssueData.severity = mantisGetObjRefFromInternalID(spiraIssue.SeverityId, xferArgs.spiraMappings.mapSeverity, xferArgs.spiraProjectID, xferArgs.mantisEnums.enuSeverity)
-            ooccIssueData.status = mantisGetObjRefFromInternalID(spiraIssue.IncidentStatusId, xferArgs.spiraMappings.mapStatus, xferArgs.spiraProjectID, xferArgs.mantisEnums.enuStatus)
+            newIssue.priority = mantisGetObjRefFromInternalID(spiraIssue.PriorityId, xferArgs.spiraMappings.mapPriority, xferArgs.spiraProjectID, xferArgs.mantisEnums.enuPriority)
+            newIssue.severity = mantisGetObjRefFromInternalID(spiraIssue.SeverityId, xferArgs.spiraMappings.mapSeverity, xferArgs.spiraProjectID, xferArgs.mantisEnums.enuSeverity)
+            newIssue.status = mantisGetObjRefFromInternalID(spiraIssue.IncidentStatusId, xferArgs.spiraMappings.mapStatus, xferArgs.spiraProjectID, xferArgs.mantisEnums.enuStatus)
 
-            ooccIssueData.fixed_in_version = mantisGetVersionFromInternalID(spiraIssue.ResolvedReleaseId, xferArgs)
-            ooccIssueData.version = mantisGetVersionFromInternalID(spiraIssue.DetectedReleaseId, xferArgs)
+            newIssue.fixed_in_version = mantisGetVersionFromInternalID(spiraIssue.ResolvedReleaseId, xferArgs)
+            newIssue.version = mantisGetVersionFromInternalID(spiraIssue.DetectedReleaseId, xferArgs)
 
-            ooccIssueData.handler = mantisGetUserKeyFromInternalID(spiraIssue.OwnerId, xferArgs, xferArgs.spiraProjectID)
-            ooccIssueData.reporter = mantisGetUserKeyFromInternalID(spiraIssue.OpenerId, xferArgs, xferArgs.spiraProjectID, True)
+            newIssue.handler = mantisGetUserKeyFromInternalID(spiraIssue.OwnerId, xferArgs, xferArgs.spiraProjectID)
+            newIssue.reporter = mantisGetUserKeyFromInternalID(spiraIssue.OpenerId, xferArgs, xferArgs.spiraProjectID, True)
 
-            ooccIssueData.custom_fields = mantisGenerateCustomFields(spiraIssue, xferArgs)
+            newIssue.custom_fields = mantisGenerateCustomFields(spiraIssue, xferArgs)
 
             'Mantis has no ids for the following values:
-            ooccIssueData.reproducibility = mantisGetObjRefFromInternalID("", {})
-            ooccIssueData.resolution = mantisGetObjRefFromInternalID("", {})
-            ooccIssueData.projection = mantisGetObjRefFromInternalID("", {})
-            ooccIssueData.eta = mantisGetObjRefFromInternalID("", {})
-            ooccIssueData.view_state = mantisGetObjRefFromInternalID("public", xferArgs.mantisEnums.enuViewState)
+            newIssue.reproducibility = mantisGetObjRefFromInternalID("", {})
+            newIssue.resolution = mantisGetObjRefFromInternalID("", {})
+            newIssue.projection = mantisGetObjRefFromInternalID("", {})
+            newIssue.eta = mantisGetObjRefFromInternalID("", {})
+            newIssue.view_state = mantisGetObjRefFromInternalID("public", xferArgs.mantisEnums.enuViewState)
 
             'Spira has no values for:
             '-- Target_Release 
@@ -2220,10 +2216,10 @@ Public Class MantisDataSync
             '-- Build
         Catch ex As Exception
             LogMessage(FuncName, " - Error transferring incident #" & spiraIssue.IncidentId & ":", ex, 1)
-            ooccIssueData = Nothing
+            newIssue = Nothing
         End Try
 
-        mantisCopyIncidentfromSpira = ooccIssueData
+        mantisCopyIncidentfromSpira = newIssue
         LogMessage(FuncName, "Leaving", EventLogEntryType.Information, 1)
     End Function
 
