@@ -135,7 +135,7 @@ Public Class MantisDataSync
     ''' <summary>
     ''' Class that holds all commonly passed variables
     '''     from MantisDataSync to
-    '''     CopyIncidentfromMantis2Spira
+    '''     spiraCopyIncidentfromMantis
     ''' </summary>
     Private Class CopyIncidentArgs
         Private _spSyncID As Integer = -1
@@ -243,10 +243,10 @@ Public Class MantisDataSync
                     End If
 
                     If custProp.CustomPropertyTypeId = CUSTOM_PROPERTY_TYPE_LIST Then
-                        Dim CopV() As SpiraImportExport.RemoteDataMapping
-                        CopV = _spClient.DataMapping_RetrieveCustomPropertyValueMappings(_spSyncID, ARTIFACT_TYPE_ID_INCIDENT, custProp.CustomPropertyId)
+                        Dim cpValueMappings() As SpiraImportExport.RemoteDataMapping
+                        cpValueMappings = _spClient.DataMapping_RetrieveCustomPropertyValueMappings(_spSyncID, ARTIFACT_TYPE_ID_INCIDENT, custProp.CustomPropertyId)
                         If Not _spMappings.mapCustomProps.CustomPropsValueList.ContainsKey(custProp.CustomPropertyId) Then
-                            _spMappings.mapCustomProps.CustomPropsValueList.Add(custProp.CustomPropertyId, CopV)
+                            _spMappings.mapCustomProps.CustomPropsValueList.Add(custProp.CustomPropertyId, cpValueMappings)
                         Else
                             LogMessage(FUNC_NAME, "Duplicate ExternalKey value """ & cpDm.ExternalKey & """ specified.", EventLogEntryType.Warning, 1001)
                         End If
@@ -276,7 +276,7 @@ Public Class MantisDataSync
         End Function
         ''' <summary>
         ''' Creates a new class to access data that is used
-        '''     by CopyIncident_MantisToSpira in order to transfer
+        '''     by spiraCopyIncidentfromMantis in order to transfer
         '''     an incident from Mantis to Spira.
         ''' </summary>
         ''' <param name="mantisUser">String Admin Login Name in Mantis</param>
@@ -730,9 +730,9 @@ Public Class MantisDataSync
         LogMessage(FName, "Entering", EventLogEntryType.Information, 1)
         mantisGetObjRefFromInternalID = Nothing
 
-        Dim IntName As String = spiraGetExtKeyFromInternalID(internalID, DataMappings, inProjectID)
+        Dim extName As String = spiraGetExtKeyFromInternalID(internalID, DataMappings, inProjectID)
         For Each item In MantisObjs
-            If item.name = IntName Then
+            If item.name = extName Then
                 mantisGetObjRefFromInternalID = item
             End If
         Next
@@ -913,13 +913,13 @@ Public Class MantisDataSync
         LogMessage(FName, "Entering", EventLogEntryType.Information, 1)
         GenerateLogFromFields = ""
 
-        Dim rteData As New SortedList(Of String, String)
+        Dim sortedLines As New SortedList(Of String, String)
         If inFields.HasEntries Then
             For Each item In inFields.FieldList
-                rteData.Add("- Field '" & item.Field & "' with value '" & item.Value & "' has no mapping.", Nothing)
+                sortedLines.Add("- Field '" & item.Field & "' with value '" & item.Value & "' has no mapping.", Nothing)
             Next
         End If
-        For Each item In rteData
+        For Each item In sortedLines
             GenerateLogFromFields = GenerateLogFromFields & item.Key & vbNewLine
         Next
 
@@ -1594,42 +1594,42 @@ Public Class MantisDataSync
             End If
         End If
 
-        Dim SpiraVal As String
+        Dim MantisVal As String
         If spiraIncident.PriorityId = -1 Then
             ReDim Preserve Reports(Reports.Length)
             If mantisIssue.priority IsNot Nothing Then
-                SpiraVal = mantisIssue.priority.name.Trim
+                MantisVal = mantisIssue.priority.name.Trim
             Else
-                SpiraVal = ""
+                MantisVal = ""
             End If
-            Reports(Reports.Length - 1) = New FieldsNoMapping.FieldTag("priority", SpiraVal)
+            Reports(Reports.Length - 1) = New FieldsNoMapping.FieldTag("priority", MantisVal)
         End If
         If spiraIncident.SeverityId = -1 Then
             ReDim Preserve Reports(Reports.Length)
             If mantisIssue.severity IsNot Nothing Then
-                SpiraVal = mantisIssue.severity.name.Trim
+                MantisVal = mantisIssue.severity.name.Trim
             Else
-                SpiraVal = ""
+                MantisVal = ""
             End If
-            Reports(Reports.Length - 1) = New FieldsNoMapping.FieldTag("severity", SpiraVal)
+            Reports(Reports.Length - 1) = New FieldsNoMapping.FieldTag("severity", MantisVal)
         End If
         If spiraIncident.OpenerId < 1 Then
             ReDim Preserve Reports(Reports.Length)
             If mantisIssue.reporter IsNot Nothing Then
-                SpiraVal = mantisIssue.reporter.name.Trim
+                MantisVal = mantisIssue.reporter.name.Trim
             Else
-                SpiraVal = ""
+                MantisVal = ""
             End If
-            Reports(Reports.Length - 1) = New FieldsNoMapping.FieldTag("user", SpiraVal)
+            Reports(Reports.Length - 1) = New FieldsNoMapping.FieldTag("user", MantisVal)
         End If
         If spiraIncident.OwnerId < 1 Then
             ReDim Preserve Reports(Reports.Length)
             If mantisIssue.handler IsNot Nothing Then
-                SpiraVal = mantisIssue.handler.name.Trim
+                MantisVal = mantisIssue.handler.name.Trim
             Else
-                SpiraVal = ""
+                MantisVal = ""
             End If
-            Reports(Reports.Length - 1) = New FieldsNoMapping.FieldTag("user", SpiraVal)
+            Reports(Reports.Length - 1) = New FieldsNoMapping.FieldTag("user", MantisVal)
         End If
 
         spiraCheckWarningIncidentStatus = Reports
@@ -1681,7 +1681,7 @@ Public Class MantisDataSync
     ''' Returns the User if for a given Spira mapping.
     ''' </summary>
     ''' <param name="internalID">Nullable InternalID Value.</param>
-    ''' <param name="inArgs">CopyIncident_Argument list.</param>
+    ''' <param name="inArgs">CopyIncidentArgs list.</param>
     ''' <param name="inProjectID">Integer - Spira ProjectID Value.</param>
     ''' <param name="isReq">Boolean isRequired - For SPIRA = "opener/owner" is true</param>
     ''' <returns>MantisSoapConnect.AccountData user.</returns>
